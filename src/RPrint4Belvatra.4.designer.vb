@@ -1,4 +1,0 @@
-Partial Public Class RPrint4Belvatra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
