@@ -264,8 +264,8 @@ Public Class Belvatra
                 ' Codes are matched by value, so several product lines with the same
                 ' PurchaseTaxCode fold into one tax row. For example, lines of 100 + 5 VAT and 200
                 ' + 10 VAT under one code give a single row of 300 and 15, and its total cell
-                ' shows 315.
-                ToArray = dtsTax.Select("PurchaseTaxCode=" & DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("PurchaseTaxCode"))
+                ' shows 315. The code is quoted to match the String column as text.
+                ToArray = dtsTax.Select("PurchaseTaxCode='" & DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("PurchaseTaxCode") & "'")
                 If ToArray.Length > 0 Then
                     ' The description is taken from the latest line with this code. Amounts from
                     ' later lines are added after Val, while the first line's values are stored as

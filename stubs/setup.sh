@@ -1,9 +1,21 @@
 #!/usr/bin/env bash
-# Gets this machine ready to build and test the plug-in: installs Debian's Mono (the plug-in
-# targets net48 and runs under Mono) when it is missing. Safe to run again.
+# Gets this machine ready to build, test and run the plug-in: installs Debian's Mono (the plug-in
+# targets net48 and runs under Mono) and PostgreSQL when they are missing, starts PostgreSQL,
+# creates the role and database of the default FENNOREN_SHOP_DB and loads stubs/db/schema.sql
+# into it (which empties the tables). Safe to run again.
 set -euo pipefail
-SUDO=""; [ "$(id -u)" -eq 0 ] || SUDO=sudo
-if ! dpkg -s mono-complete libgdiplus >/dev/null 2>&1; then
+cd "$(dirname "$0")/.."
+SUDO=""; AS_PG="runuser -u postgres --"
+[ "$(id -u)" -eq 0 ] || { SUDO=sudo; AS_PG="sudo -u postgres"; }
+if ! dpkg -s mono-complete libgdiplus postgresql >/dev/null 2>&1; then
     $SUDO apt-get update -q
-    DEBIAN_FRONTEND=noninteractive $SUDO apt-get install -y -q mono-complete libgdiplus
+    DEBIAN_FRONTEND=noninteractive $SUDO apt-get install -y -q mono-complete libgdiplus postgresql
 fi
+PGVER=$(ls /usr/lib/postgresql | sort -V | tail -1)
+pg_lsclusters -h | grep -q "^$PGVER main" || $SUDO pg_createcluster "$PGVER" main
+pg_lsclusters -h | grep -q "^$PGVER main .* online" || $SUDO pg_ctlcluster "$PGVER" main start
+$AS_PG psql -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'fennoren'" | grep -q 1 ||
+    $AS_PG psql -qc "CREATE ROLE fennoren LOGIN PASSWORD 'fennoren'"
+$AS_PG psql -tAc "SELECT 1 FROM pg_database WHERE datname = 'fennoren_shop'" | grep -q 1 ||
+    $AS_PG psql -qc "CREATE DATABASE fennoren_shop OWNER fennoren"
+PGPASSWORD=fennoren PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U fennoren -d fennoren_shop -q -v ON_ERROR_STOP=1 -f stubs/db/schema.sql
