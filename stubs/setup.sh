@@ -2,7 +2,8 @@
 # Gets this machine ready to build, test and run the plug-in: installs Debian's Mono (the plug-in
 # targets net48 and runs under Mono) and PostgreSQL when they are missing, starts PostgreSQL,
 # creates the role and database of the default FENNOREN_SHOP_DB and loads stubs/db/schema.sql
-# into it (which empties the tables). Safe to run again.
+# into it (which empties the tables), then the sample order stubs/db/sample-order.sql. Safe to
+# run again.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 SUDO=""; AS_PG="runuser -u postgres --"
@@ -19,3 +20,4 @@ $AS_PG psql -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'fennoren'" | grep -q 1
 $AS_PG psql -tAc "SELECT 1 FROM pg_database WHERE datname = 'fennoren_shop'" | grep -q 1 ||
     $AS_PG psql -qc "CREATE DATABASE fennoren_shop OWNER fennoren"
 PGPASSWORD=fennoren PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U fennoren -d fennoren_shop -q -v ON_ERROR_STOP=1 -f stubs/db/schema.sql
+PGPASSWORD=fennoren PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U fennoren -d fennoren_shop -q -v ON_ERROR_STOP=1 -f stubs/db/sample-order.sql
