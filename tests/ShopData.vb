@@ -7,7 +7,7 @@ Module ShopData
     Public ReadOnly OrderDate As New Date(2014, 3, 5)
 
     Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using Con As New NpgsqlConnection(Helper.ConnectionString)
+        Using Con As NpgsqlConnection = CType(Helper.GetConnection(), NpgsqlConnection)
             Con.Open()
             Using Cmd As New NpgsqlCommand(sql, Con)
                 For Index As Integer = 0 To values.Length - 1

@@ -9,7 +9,7 @@ Namespace Fennoren.Web.Help
     Public Class Helper
 
         ''' <summary>The shop database's connection string: FENNOREN_SHOP_DB, else the database on this machine.</summary>
-        Public Shared ReadOnly Property ConnectionString As String
+        Private Shared ReadOnly Property ConnectionString As String
             Get
                 Dim Setting As String = Environment.GetEnvironmentVariable("FENNOREN_SHOP_DB")
                 If String.IsNullOrEmpty(Setting) Then Setting = "Host=localhost;Database=fennoren_shop;Username=fennoren;Password=fennoren"
