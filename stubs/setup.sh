@@ -19,5 +19,5 @@ $AS_PG psql -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'fennoren'" | grep -q 1
     $AS_PG psql -qc "CREATE ROLE fennoren LOGIN PASSWORD 'fennoren'"
 $AS_PG psql -tAc "SELECT 1 FROM pg_database WHERE datname = 'fennoren_shop'" | grep -q 1 ||
     $AS_PG psql -qc "CREATE DATABASE fennoren_shop OWNER fennoren"
-PGPASSWORD=fennoren PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U fennoren -d fennoren_shop -q -v ON_ERROR_STOP=1 -f stubs/db/schema.sql
-PGPASSWORD=fennoren PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U fennoren -d fennoren_shop -q -v ON_ERROR_STOP=1 -f stubs/db/sample-order.sql
+PGPASSWORD=fennoren PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U fennoren -d fennoren_shop -q -v ON_ERROR_STOP=1 \
+    -f stubs/db/schema.sql -f stubs/db/sample-order.sql

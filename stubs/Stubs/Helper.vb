@@ -28,7 +28,7 @@ Namespace Fennoren.Web.Help
         ''' SupplierNotFoundException.
         ''' </summary>
         Public Shared Function GetResult4StoredProcedure(ByVal procedureName As String, ByVal value As Object) As String
-            Using Con As New NpgsqlConnection(ConnectionString)
+            Using Con As NpgsqlConnection = CType(GetConnection(), NpgsqlConnection)
                 Con.Open()
                 Using Cmd As New NpgsqlCommand("SELECT " & procedureName & "(@value)", Con)
                     Cmd.Parameters.AddWithValue("value", value)
