@@ -144,8 +144,8 @@ Public Class Belvatra
                         If CHKFROM1.Attributes("LandLine").Value <> "" Then
                             sbelse = sbelse + ","
                         Else
-                            If CHKFROM1.Attributes("Email").Value <> "" And CHKFROM1.Attributes("LandLine").Value <> "" Then
-                                sbelse = ""
+                            If CHKFROM1.Attributes("Email").Value <> "" Then
+                                sbelse = sbelse + ","
                             End If
                         End If
                     End If
@@ -379,7 +379,7 @@ Public Class Belvatra
         Finally
             ' The connection opened at the start is closed here whether the report was built or an
             ' exception was thrown.
-            If Con.State <> ConnectionState.Closed Then Con.Close()
+            If Con IsNot Nothing AndAlso Con.State <> ConnectionState.Closed Then Con.Close()
         End Try
     End Function
 #Region "Properties & Constructor"
