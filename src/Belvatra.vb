@@ -53,7 +53,7 @@ Public Class Belvatra
             Dim mReport As RPrint4Belvatra = New RPrint4Belvatra
             Dim StoreXml As String
             Dim StoreXmlDoc As System.Xml.XmlDocument
-            Dim CHKFROM1 As System.Xml.XmlNode
+            Dim StoreNode As System.Xml.XmlNode
             Dim ParamHash As New Hashtable
             ParamHash.Add("PODate", sDate)
             ParamHash.Add("PONumber", Print_TransactionNumber)
@@ -89,97 +89,97 @@ Public Class Belvatra
             End If
             ' Every attribute read below must be present. A missing one makes Attributes(...)
             ' return Nothing, and .Value then throws NullReferenceException.
-            CHKFROM1 = StoreXmlDoc.SelectSingleNode("//StoreDetails/Store")
+            StoreNode = StoreXmlDoc.SelectSingleNode("//StoreDetails/Store")
             ' Both formats come from the same store precision. PrecisionAmount is used with
             ' Format() in code, and StorePrecision4Report is the format string for data-bound
             ' cells.
-            PrecisionAmount = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(CHKFROM1.Attributes("Precision").Value)
-            StorePrecision4Report = Fennoren.Web.Help.Helper.GetStorePrecision4Reports(CHKFROM1.Attributes("Precision").Value)
-            If CHKFROM1.Attributes("StoreBrandName").Value <> "" Then
-                mReport.lblbname.Text = CHKFROM1.Attributes("StoreBrandName").Value
+            PrecisionAmount = Fennoren.Web.Help.Helper.GetPrecision4FormatFnc(StoreNode.Attributes("Precision").Value)
+            StorePrecision4Report = Fennoren.Web.Help.Helper.GetStorePrecision4Reports(StoreNode.Attributes("Precision").Value)
+            If StoreNode.Attributes("StoreBrandName").Value <> "" Then
+                mReport.lblbname.Text = StoreNode.Attributes("StoreBrandName").Value
             End If
             ' This block runs when at least one of the three address lines is non-empty.
-            If CHKFROM1.Attributes("Address1").Value & CHKFROM1.Attributes("Address2").Value & CHKFROM1.Attributes("Address3").Value <> "" Then
-                mReport.cellbaddress.Text = CHKFROM1.Attributes("Address1").Value & "," & CHKFROM1.Attributes("Address2").Value & "," & CHKFROM1.Attributes("Address3").Value
-                If CHKFROM1.Attributes("StoreBrandName").Value <> "" Then
-                    mReport.baddress1.Text = CHKFROM1.Attributes("StoreBrandName").Value & "."
+            If StoreNode.Attributes("Address1").Value & StoreNode.Attributes("Address2").Value & StoreNode.Attributes("Address3").Value <> "" Then
+                mReport.cellbaddress.Text = StoreNode.Attributes("Address1").Value & "," & StoreNode.Attributes("Address2").Value & "," & StoreNode.Attributes("Address3").Value
+                If StoreNode.Attributes("StoreBrandName").Value <> "" Then
+                    mReport.baddress1.Text = StoreNode.Attributes("StoreBrandName").Value & "."
                 End If
-                mReport.baddress2.Text = CHKFROM1.Attributes("Address1").Value & CHKFROM1.Attributes("Address2").Value
-                If CHKFROM1.Attributes("StoreBrandName").Value <> "" Then
-                    mReport.daddress1.Text = CHKFROM1.Attributes("StoreBrandName").Value & "."
+                mReport.baddress2.Text = StoreNode.Attributes("Address1").Value & StoreNode.Attributes("Address2").Value
+                If StoreNode.Attributes("StoreBrandName").Value <> "" Then
+                    mReport.daddress1.Text = StoreNode.Attributes("StoreBrandName").Value & "."
                 End If
-                mReport.daddress2.Text = CHKFROM1.Attributes("Address1").Value & ","
+                mReport.daddress2.Text = StoreNode.Attributes("Address1").Value & ","
             End If
-            If CHKFROM1.Attributes("Address1").Value <> "" Then
-                SBAddress.Append(CHKFROM1.Attributes("Address1").Value)
+            If StoreNode.Attributes("Address1").Value <> "" Then
+                SBAddress.Append(StoreNode.Attributes("Address1").Value)
             End If
-            If CHKFROM1.Attributes("Address2").Value <> "" Then
-                SBAddress.Append("," & vbCrLf & CHKFROM1.Attributes("Address2").Value)
+            If StoreNode.Attributes("Address2").Value <> "" Then
+                SBAddress.Append("," & vbCrLf & StoreNode.Attributes("Address2").Value)
             End If
-            If CHKFROM1.Attributes("Address3").Value <> "" Then
-                SBAddress.Append("," & vbCrLf & CHKFROM1.Attributes("Address3").Value)
+            If StoreNode.Attributes("Address3").Value <> "" Then
+                SBAddress.Append("," & vbCrLf & StoreNode.Attributes("Address3").Value)
             End If
             Dim sbelse As String
             ' The whole address, contact, tax number, order number, date and total block runs only
             ' when City is not zero. With City 0 those report cells keep their designer text. City
             ' is compared as a number, so a non-numeric value throws InvalidCastException.
-            If CHKFROM1.Attributes("City").Value <> 0 Then
+            If StoreNode.Attributes("City").Value <> 0 Then
                 ' The contact line joins e-mail, landline and mobile with commas, skipping empty
                 ' ones. For example, e-mail "x@y", landline "123" and mobile "456" give " e-mail:
                 ' x@y,Tele:123,Ph:456".
                 sbelse = ""
-                If CHKFROM1.Attributes("Email").Value <> "" Then
-                    sbelse = sbelse & " e-mail: " & CHKFROM1.Attributes("Email").Value
+                If StoreNode.Attributes("Email").Value <> "" Then
+                    sbelse = sbelse & " e-mail: " & StoreNode.Attributes("Email").Value
                 End If
-                If CHKFROM1.Attributes("LandLine").Value <> "" Then
-                    If CHKFROM1.Attributes("Email").Value <> "" Then
+                If StoreNode.Attributes("LandLine").Value <> "" Then
+                    If StoreNode.Attributes("Email").Value <> "" Then
                         sbelse = sbelse + ","
                     End If
-                    sbelse = sbelse & "Tele:" & CHKFROM1.Attributes("LandLine").Value
+                    sbelse = sbelse & "Tele:" & StoreNode.Attributes("LandLine").Value
                 End If
-                If CHKFROM1.Attributes("Mobile").Value <> "" Then
-                    If CHKFROM1.Attributes("Email").Value <> "" And CHKFROM1.Attributes("LandLine").Value <> "" Then
+                If StoreNode.Attributes("Mobile").Value <> "" Then
+                    If StoreNode.Attributes("Email").Value <> "" And StoreNode.Attributes("LandLine").Value <> "" Then
                         sbelse = sbelse + ","
                     Else
-                        If CHKFROM1.Attributes("LandLine").Value <> "" Then
+                        If StoreNode.Attributes("LandLine").Value <> "" Then
                             sbelse = sbelse + ","
                         Else
-                            If CHKFROM1.Attributes("Email").Value <> "" Then
+                            If StoreNode.Attributes("Email").Value <> "" Then
                                 sbelse = sbelse + ","
                             End If
                         End If
                     End If
-                    sbelse = sbelse & "Ph:" & CHKFROM1.Attributes("Mobile").Value
+                    sbelse = sbelse & "Ph:" & StoreNode.Attributes("Mobile").Value
                 End If
                 ' This replaces the comma-separated address set above. Here the three address
                 ' lines are joined with no separator, followed by the city name and pincode.
-                mReport.cellbaddress.Text = CHKFROM1.Attributes("Address1").Value & CHKFROM1.Attributes("Address2").Value & CHKFROM1.Attributes("Address3").Value & "," & CHKFROM1.Attributes("CityName").Value & "," & CHKFROM1.Attributes("Pincode").Value
+                mReport.cellbaddress.Text = StoreNode.Attributes("Address1").Value & StoreNode.Attributes("Address2").Value & StoreNode.Attributes("Address3").Value & "," & StoreNode.Attributes("CityName").Value & "," & StoreNode.Attributes("Pincode").Value
                 mReport.cellbaddress1.Text = sbelse
-                mReport.baddress3.Text = CHKFROM1.Attributes("Address3").Value & "," & CHKFROM1.Attributes("CityName").Value & "," & CHKFROM1.Attributes("Pincode").Value & "."
-                mReport.bpin.Text = "e_mail:" & CHKFROM1.Attributes("Email").Value
-                mReport.btele.Text = "Tele:" & CHKFROM1.Attributes("LandLine").Value
-                If CHKFROM1.Attributes("TINNumber").Value <> "" Then
-                    mReport.billtin.Text = "TIN No: " & CHKFROM1.Attributes("TINNumber").Value
+                mReport.baddress3.Text = StoreNode.Attributes("Address3").Value & "," & StoreNode.Attributes("CityName").Value & "," & StoreNode.Attributes("Pincode").Value & "."
+                mReport.bpin.Text = "e_mail:" & StoreNode.Attributes("Email").Value
+                mReport.btele.Text = "Tele:" & StoreNode.Attributes("LandLine").Value
+                If StoreNode.Attributes("TINNumber").Value <> "" Then
+                    mReport.billtin.Text = "TIN No: " & StoreNode.Attributes("TINNumber").Value
                 End If
 
-                If CHKFROM1.Attributes("CSTNumber").Value <> "" Then
-                    mReport.billcst.Text = "CST No:" & CHKFROM1.Attributes("CSTNumber").Value
+                If StoreNode.Attributes("CSTNumber").Value <> "" Then
+                    mReport.billcst.Text = "CST No:" & StoreNode.Attributes("CSTNumber").Value
                 End If
-                mReport.daddress3.Text = CHKFROM1.Attributes("Address2").Value & ","
-                If CHKFROM1.Attributes("LandLine").Value <> "" Or CHKFROM1.Attributes("Mobile").Value <> "" Then
+                mReport.daddress3.Text = StoreNode.Attributes("Address2").Value & ","
+                If StoreNode.Attributes("LandLine").Value <> "" Or StoreNode.Attributes("Mobile").Value <> "" Then
                     ' Both labels print once either number exists. For example, with only a mobile
                     ' the cell reads "Tele:,Ph:456".
-                    mReport.dtele.Text = "Tele:" & CHKFROM1.Attributes("LandLine").Value & ",Ph:" & CHKFROM1.Attributes("Mobile").Value
+                    mReport.dtele.Text = "Tele:" & StoreNode.Attributes("LandLine").Value & ",Ph:" & StoreNode.Attributes("Mobile").Value
                 End If
-                mReport.dpin.Text = CHKFROM1.Attributes("Address3").Value & "," & CHKFROM1.Attributes("CityName").Value & "-" & CHKFROM1.Attributes("Pincode").Value & "."
-                If CHKFROM1.Attributes("CSTNumber").Value <> "" Then
-                    mReport.deliverycst.Text = "CST: " & CHKFROM1.Attributes("CSTNumber").Value
+                mReport.dpin.Text = StoreNode.Attributes("Address3").Value & "," & StoreNode.Attributes("CityName").Value & "-" & StoreNode.Attributes("Pincode").Value & "."
+                If StoreNode.Attributes("CSTNumber").Value <> "" Then
+                    mReport.deliverycst.Text = "CST: " & StoreNode.Attributes("CSTNumber").Value
                 End If
-                If CHKFROM1.Attributes("TINNumber").Value <> "" Then
-                    mReport.deliverytin.Text = "TIN No:" & CHKFROM1.Attributes("TINNumber").Value
+                If StoreNode.Attributes("TINNumber").Value <> "" Then
+                    mReport.deliverytin.Text = "TIN No:" & StoreNode.Attributes("TINNumber").Value
                 End If
-                If CHKFROM1.Attributes("StoreBrandName").Value <> "" Then
-                    mReport.cellbrandnames.Text = CHKFROM1.Attributes("StoreBrandName").Value
+                If StoreNode.Attributes("StoreBrandName").Value <> "" Then
+                    mReport.cellbrandnames.Text = StoreNode.Attributes("StoreBrandName").Value
                 End If
                 mReport.cellpnumber.Text = Print_TransactionNumber
                 mReport.celldate.Text = Format(CDate(sDate), "dd-MMM-yy")
@@ -191,11 +191,11 @@ Public Class Belvatra
             If DSPOCopy.Tables(0).Rows(0)("TransactionValidity") = 1 Then
             End If
             SBAddress.Remove(0, SBAddress.Length)
-            If CHKFROM1.Attributes("TINNumber").Value <> "" Then
-                SBAddress.Append("TIN : " & CHKFROM1.Attributes("TINNumber").Value)
+            If StoreNode.Attributes("TINNumber").Value <> "" Then
+                SBAddress.Append("TIN : " & StoreNode.Attributes("TINNumber").Value)
             End If
-            If CHKFROM1.Attributes("TINNumber").Value <> "" Then
-                SBAddress.Append(vbCrLf & "CST No : " & CHKFROM1.Attributes("CSTNumber").Value)
+            If StoreNode.Attributes("TINNumber").Value <> "" Then
+                SBAddress.Append(vbCrLf & "CST No : " & StoreNode.Attributes("CSTNumber").Value)
             End If
             SBAddress.Remove(0, SBAddress.Length)
 
@@ -227,11 +227,11 @@ Public Class Belvatra
                 If SupplierNode.Attributes("SPAddress3").Value <> String.Empty Then
                     mReport.spin.Text = SupplierNode.Attributes("SPAddress3").Value & ","
                 End If
-                If CHKFROM1.Attributes("City").Value <> 0 Then
-                    SBAddress.Append("," & vbCrLf & LCase(CHKFROM1.Attributes("CityName").Value))
+                If StoreNode.Attributes("City").Value <> 0 Then
+                    SBAddress.Append("," & vbCrLf & LCase(StoreNode.Attributes("CityName").Value))
                 End If
-                If CHKFROM1.Attributes("Pincode").Value <> String.Empty Then
-                    SBAddress.Append(" " + CHKFROM1.Attributes("Pincode").Value)
+                If StoreNode.Attributes("Pincode").Value <> String.Empty Then
+                    SBAddress.Append(" " + StoreNode.Attributes("Pincode").Value)
                 End If
                 ' As with the store, both labels print when either supplier number is present.
                 If SupplierNode.Attributes("SPLandLine").Value <> String.Empty Or SupplierNode.Attributes("SPMobile").Value <> String.Empty Then
