@@ -119,7 +119,7 @@ Public Class Belvatra
             If StoreNode.Attributes("Address3").Value <> "" Then
                 SBAddress.Append("," & vbCrLf & StoreNode.Attributes("Address3").Value)
             End If
-            Dim sbelse As String
+            Dim ContactLine As String
             ' The whole address, contact, tax number, order number, date and total block runs only
             ' when City is not zero. With City 0 those report cells keep their designer text. City
             ' is compared as a number, so a non-numeric value throws InvalidCastException.
@@ -127,34 +127,34 @@ Public Class Belvatra
                 ' The contact line joins e-mail, landline and mobile with commas, skipping empty
                 ' ones. For example, e-mail "x@y", landline "123" and mobile "456" give " e-mail:
                 ' x@y,Tele:123,Ph:456".
-                sbelse = ""
+                ContactLine = ""
                 If StoreNode.Attributes("Email").Value <> "" Then
-                    sbelse = sbelse & " e-mail: " & StoreNode.Attributes("Email").Value
+                    ContactLine = ContactLine & " e-mail: " & StoreNode.Attributes("Email").Value
                 End If
                 If StoreNode.Attributes("LandLine").Value <> "" Then
                     If StoreNode.Attributes("Email").Value <> "" Then
-                        sbelse = sbelse + ","
+                        ContactLine = ContactLine + ","
                     End If
-                    sbelse = sbelse & "Tele:" & StoreNode.Attributes("LandLine").Value
+                    ContactLine = ContactLine & "Tele:" & StoreNode.Attributes("LandLine").Value
                 End If
                 If StoreNode.Attributes("Mobile").Value <> "" Then
                     If StoreNode.Attributes("Email").Value <> "" And StoreNode.Attributes("LandLine").Value <> "" Then
-                        sbelse = sbelse + ","
+                        ContactLine = ContactLine + ","
                     Else
                         If StoreNode.Attributes("LandLine").Value <> "" Then
-                            sbelse = sbelse + ","
+                            ContactLine = ContactLine + ","
                         Else
                             If StoreNode.Attributes("Email").Value <> "" Then
-                                sbelse = sbelse + ","
+                                ContactLine = ContactLine + ","
                             End If
                         End If
                     End If
-                    sbelse = sbelse & "Ph:" & StoreNode.Attributes("Mobile").Value
+                    ContactLine = ContactLine & "Ph:" & StoreNode.Attributes("Mobile").Value
                 End If
                 ' This replaces the comma-separated address set above. Here the three address
                 ' lines are joined with no separator, followed by the city name and pincode.
                 mReport.cellbaddress.Text = StoreNode.Attributes("Address1").Value & StoreNode.Attributes("Address2").Value & StoreNode.Attributes("Address3").Value & "," & StoreNode.Attributes("CityName").Value & "," & StoreNode.Attributes("Pincode").Value
-                mReport.cellbaddress1.Text = sbelse
+                mReport.cellbaddress1.Text = ContactLine
                 mReport.baddress3.Text = StoreNode.Attributes("Address3").Value & "," & StoreNode.Attributes("CityName").Value & "," & StoreNode.Attributes("Pincode").Value & "."
                 mReport.bpin.Text = "e_mail:" & StoreNode.Attributes("Email").Value
                 mReport.btele.Text = "Tele:" & StoreNode.Attributes("LandLine").Value
