@@ -259,20 +259,20 @@ Public Class Belvatra
             dtsTax.Columns.Add(New DataColumn("Vat", System.Type.GetType("System.Decimal")))
             Dim IntRowCount, IntRowIndex As Integer
             Dim DRow As DataRow
-            Dim ToArray As Array
+            Dim MatchingTaxRows As Array
             For IntRowIndex = 0 To DSPOCopyDetail.Tables(0).Rows.Count - 1
                 ' Codes are matched by value, so several product lines with the same
                 ' PurchaseTaxCode fold into one tax row. For example, lines of 100 + 5 VAT and 200
                 ' + 10 VAT under one code give a single row of 300 and 15, and its total cell
                 ' shows 315. The code is quoted to match the String column as text.
-                ToArray = dtsTax.Select("PurchaseTaxCode='" & DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("PurchaseTaxCode") & "'")
-                If ToArray.Length > 0 Then
+                MatchingTaxRows = dtsTax.Select("PurchaseTaxCode='" & DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("PurchaseTaxCode") & "'")
+                If MatchingTaxRows.Length > 0 Then
                     ' The description is taken from the latest line with this code. Amounts from
                     ' later lines are added after Val, while the first line's values are stored as
                     ' they are.
-                    ToArray(0)("TaxDescription") = DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("TaxDescription")
-                    ToArray(0)("NetAmount") = ToArray(0)("NetAmount") + Val(DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("NetAmount"))
-                    ToArray(0)("Vat") = ToArray(0)("Vat") + Val(DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("Vat"))
+                    MatchingTaxRows(0)("TaxDescription") = DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("TaxDescription")
+                    MatchingTaxRows(0)("NetAmount") = MatchingTaxRows(0)("NetAmount") + Val(DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("NetAmount"))
+                    MatchingTaxRows(0)("Vat") = MatchingTaxRows(0)("Vat") + Val(DSPOCopyDetail.Tables(0).Rows(IntRowIndex)("Vat"))
                 Else
 
                     DRow = dtsTax.NewRow()
@@ -287,40 +287,40 @@ Public Class Belvatra
             dtsTax.AcceptChanges()
             Dim TaxTextFontName As String = "Tahoma"
             Dim TaxTextFontSize As Integer = 8
-            Dim mXRTableCell4 As DevExpress.XtraReports.UI.XRTableCell
-            Dim mXRTableRow4 As DevExpress.XtraReports.UI.XRTableRow
+            Dim TaxCell As DevExpress.XtraReports.UI.XRTableCell
+            Dim TaxRow As DevExpress.XtraReports.UI.XRTableRow
             ' The bold font is applied only to the Total row.
             Dim FntTax As System.Drawing.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
             ' Each tax code gets one table row of four cells: description, net amount, VAT, and
             ' net plus VAT, all right-aligned except the description.
             For IntRowIndex = 0 To dtsTax.Rows.Count - 1
                 DRow = dtsTax.Rows(IntRowIndex)
-                mXRTableRow4 = New DevExpress.XtraReports.UI.XRTableRow()
-                mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-                mXRTableCell4.Text = DRow("TaxDescription")
-                mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
-                mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-                mXRTableRow4.Cells.Add(mXRTableCell4)
+                TaxRow = New DevExpress.XtraReports.UI.XRTableRow()
+                TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+                TaxCell.Text = DRow("TaxDescription")
+                TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+                TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+                TaxRow.Cells.Add(TaxCell)
 
-                mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-                mXRTableCell4.Text = Format(DRow("NetAmount"), PrecisionAmount)
-                mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-                mXRTableRow4.Cells.Add(mXRTableCell4)
+                TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+                TaxCell.Text = Format(DRow("NetAmount"), PrecisionAmount)
+                TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+                TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+                TaxRow.Cells.Add(TaxCell)
 
-                mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-                mXRTableCell4.Text = Format(DRow("Vat"), PrecisionAmount)
-                mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-                mXRTableRow4.Cells.Add(mXRTableCell4)
+                TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+                TaxCell.Text = Format(DRow("Vat"), PrecisionAmount)
+                TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+                TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+                TaxRow.Cells.Add(TaxCell)
 
-                mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-                mXRTableCell4.BorderColor = System.Drawing.Color.Black
-                mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                mXRTableCell4.Text = Format((DRow("NetAmount") + DRow("Vat")), PrecisionAmount)
-                mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-                mXRTableRow4.Cells.Add(mXRTableCell4)
-                mReport.TblTax.Rows.Add(mXRTableRow4)
+                TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+                TaxCell.BorderColor = System.Drawing.Color.Black
+                TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+                TaxCell.Text = Format((DRow("NetAmount") + DRow("Vat")), PrecisionAmount)
+                TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+                TaxRow.Cells.Add(TaxCell)
+                mReport.TblTax.Rows.Add(TaxRow)
                 ' Product lines are numbered from 1 in detail order to fill the SNo column bound
                 ' to cellsno. This only happens when there is at least one tax row, which means at
                 ' least one product line.
@@ -330,32 +330,32 @@ Public Class Belvatra
             Next
             ' The bold Total row takes SubTotal, TotalVat and TotalAmount from the header row. It
             ' does not add up the tax rows above it.
-            mXRTableRow4 = New DevExpress.XtraReports.UI.XRTableRow()
-            mXRTableRow4.Font = FntTax
-            mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-            mXRTableCell4.Text = "Total"
-            mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
-            mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-            mXRTableRow4.Cells.Add(mXRTableCell4)
+            TaxRow = New DevExpress.XtraReports.UI.XRTableRow()
+            TaxRow.Font = FntTax
+            TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+            TaxCell.Text = "Total"
+            TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+            TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+            TaxRow.Cells.Add(TaxCell)
 
-            mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-            mXRTableCell4.Text = Format(Val(DSPOCopy.Tables(0).Rows(0)("SubTotal")), PrecisionAmount)
-            mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-            mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-            mXRTableRow4.Cells.Add(mXRTableCell4)
+            TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+            TaxCell.Text = Format(Val(DSPOCopy.Tables(0).Rows(0)("SubTotal")), PrecisionAmount)
+            TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+            TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+            TaxRow.Cells.Add(TaxCell)
 
-            mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-            mXRTableCell4.Text = Format(Val(DSPOCopy.Tables(0).Rows(0)("TotalVat")), PrecisionAmount)
-            mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-            mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-            mXRTableRow4.Cells.Add(mXRTableCell4)
+            TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+            TaxCell.Text = Format(Val(DSPOCopy.Tables(0).Rows(0)("TotalVat")), PrecisionAmount)
+            TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+            TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+            TaxRow.Cells.Add(TaxCell)
 
-            mXRTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
-            mXRTableCell4.Text = Format(Val(DSPOCopy.Tables(0).Rows(0)("TotalAmount")), PrecisionAmount)
-            mXRTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-            mXRTableCell4.Borders = DevExpress.XtraPrinting.BorderSide.None
-            mXRTableRow4.Cells.Add(mXRTableCell4)
-            mReport.TblTax.Rows.Add(mXRTableRow4)
+            TaxCell = New DevExpress.XtraReports.UI.XRTableCell()
+            TaxCell.Text = Format(Val(DSPOCopy.Tables(0).Rows(0)("TotalAmount")), PrecisionAmount)
+            TaxCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+            TaxCell.Borders = DevExpress.XtraPrinting.BorderSide.None
+            TaxRow.Cells.Add(TaxCell)
+            mReport.TblTax.Rows.Add(TaxRow)
             ' These paths name a DeptClass table and its Dept_Products relation in the detail
             ' dataset. If either name changes in the detail XML, every bound product cell breaks,
             ' even though the report's DataMember is "Products".
