@@ -290,7 +290,7 @@ Public Class Belvatra
             Dim TaxCell As DevExpress.XtraReports.UI.XRTableCell
             Dim TaxRow As DevExpress.XtraReports.UI.XRTableRow
             ' The bold font is applied only to the Total row.
-            Dim FntTax As System.Drawing.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+            Dim FntTax As System.Drawing.Font = New System.Drawing.Font(TaxTextFontName, 8.25!, System.Drawing.FontStyle.Bold)
             ' Each tax code gets one table row of four cells: description, net amount, VAT, and
             ' net plus VAT, all right-aligned except the description.
             For IntRowIndex = 0 To dtsTax.Rows.Count - 1
