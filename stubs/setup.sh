@@ -14,7 +14,13 @@ if ! dpkg -s mono-complete libgdiplus postgresql >/dev/null 2>&1; then
 fi
 PGVER=$(ls /usr/lib/postgresql | sort -V | tail -1)
 pg_lsclusters -h | grep -q "^$PGVER main" || $SUDO pg_createcluster "$PGVER" main
-pg_lsclusters -h | grep -q "^$PGVER main .* online" || $SUDO pg_ctlcluster "$PGVER" main start
+if ! pg_lsclusters -h | grep -q "^$PGVER main .* online"; then
+    # With the cluster down, a socket lock left by a server that did not stop cleanly is stale;
+    # the server refuses to start while another process happens to have the pid written in it.
+    CLUSTER_PORT=$(pg_lsclusters -h | awk -v v="$PGVER" '$1 == v && $2 == "main" { print $3 }')
+    $SUDO rm -f "/var/run/postgresql/.s.PGSQL.$CLUSTER_PORT.lock"
+    $SUDO pg_ctlcluster "$PGVER" main start
+fi
 $AS_PG psql -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'fennoren'" | grep -q 1 ||
     $AS_PG psql -qc "CREATE ROLE fennoren LOGIN PASSWORD 'fennoren'"
 $AS_PG psql -tAc "SELECT 1 FROM pg_database WHERE datname = 'fennoren_shop'" | grep -q 1 ||
